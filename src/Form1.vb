@@ -10,6 +10,9 @@ Partial Public Class Form1
 
     End Sub
 
+  Dim weight, vel, velocity, diam, cross As Double
+  Dim hatcher, hatchers, taylor, pritchett As Double
+
   Public Shared Sub Main()
     Application.Run(New Form1())
   End Sub
