@@ -76,54 +76,62 @@ Partial Public Class Form1
 
 
   Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hatcherbox.TextChanged
-  hatcher = hatcherbox.Text
+  If IsNumeric(hatcherbox.Text) Then
+    hatcher = hatcherbox.Text
+  End If
   End Sub
 
   Private Sub hatchersbox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hatchersbox.TextChanged
-  hatchers = hatchersbox.Text
+  If IsNumeric(hatchersbox.Text) Then
+    hatchers = hatchersbox.Text
+  End If
   End Sub
 
   Private Sub taylorbox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles taylorbox.TextChanged
-  taylor = taylorbox.Text
+  If IsNumeric(taylorbox.Text) Then
+    taylor = taylorbox.Text
+  End If
   End Sub
 
   Private Sub pritchettbox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pritchettbox.TextChanged
-  pritchett = pritchettbox.Text
+  If IsNumeric(pritchettbox.Text) Then
+    pritchett = pritchettbox.Text
+  End If
   End Sub
 
   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-  ' This scales whatever the boxes show now, so each click compounds; two clicks give 0.81. Press
+  ' This scales the boxes' latest numeric values, so each click compounds; two clicks give 0.81. Press
   ' Calculate again to reset.
-  hatcherbox.Text = hatcherbox.Text * 0.9
-  hatchersbox.Text = hatchersbox.Text * 0.9
-  taylorbox.Text = taylorbox.Text * 0.9
-  pritchettbox.Text = pritchettbox.Text * 0.9
+  hatcherbox.Text = hatcher * 0.9
+  hatchersbox.Text = hatchers * 0.9
+  taylorbox.Text = taylor * 0.9
+  pritchettbox.Text = pritchett * 0.9
   End Sub
 
   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-  hatcherbox.Text = hatcherbox.Text * 0.7
-  hatchersbox.Text = hatchersbox.Text * 0.7
-  taylorbox.Text = taylorbox.Text * 0.7
-  pritchettbox.Text = pritchettbox.Text * 0.7
+  hatcherbox.Text = hatcher * 0.7
+  hatchersbox.Text = hatchers * 0.7
+  taylorbox.Text = taylor * 0.7
+  pritchettbox.Text = pritchett * 0.7
   End Sub
 
 
   Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
   ' This tests the velocity box's latest numeric value, even one typed after the last calculation.
   If vel > 1088 Then
-    hatcherbox.Text = hatcherbox.Text * 1.25
-    hatchersbox.Text = hatchersbox.Text * 1.25
-    taylorbox.Text = taylorbox.Text * 1.25
-    pritchettbox.Text = pritchettbox.Text * 1.25
+    hatcherbox.Text = hatcher * 1.25
+    hatchersbox.Text = hatchers * 1.25
+    taylorbox.Text = taylor * 1.25
+    pritchettbox.Text = pritchett * 1.25
   End If
   End Sub
 
   Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
   If vel > 1088 Then
-    hatcherbox.Text = hatcherbox.Text * 1.35
-    hatchersbox.Text = hatchersbox.Text * 1.35
-    taylorbox.Text = taylorbox.Text * 1.35
-    pritchettbox.Text = pritchettbox.Text * 1.35
+    hatcherbox.Text = hatcher * 1.35
+    hatchersbox.Text = hatchers * 1.35
+    taylorbox.Text = taylor * 1.35
+    pritchettbox.Text = pritchett * 1.35
   End If
 
   End Sub

@@ -75,4 +75,17 @@ Public Class Form1Tests
       Assert.Equal(before(i) * factor, after(i), 6)
     Next
   End Sub
+
+  <Fact>
+  Public Sub BulletTypeNeedsNoNumericFigures()
+    Enter("velbox", "1100")
+    For Each button In {"Button2", "Button3", "Button4", "Button5"}
+      Click(button)
+    Next
+    Assert.Equal(New Double() {0, 0, 0, 0}, Lethality())
+    Calculate("230", "850", "45")
+    Enter("hatcherbox", "")
+    Click("Button2")
+    Assert.Equal(58.69979 * 0.9, Read("hatcherbox"), 4)
+  End Sub
 End Class
