@@ -22,7 +22,7 @@ Partial Public Class Form1
   End Sub
 
 
-  Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles weightbox.TextChanged
+  Private Sub weightbox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles weightbox.TextChanged
   ' Non-numeric text is ignored, so the last numeric entry stays in use.
   If IsNumeric(weightbox.Text) Then
     weight = weightbox.Text
@@ -75,7 +75,7 @@ Partial Public Class Form1
   End Sub
 
 
-  Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hatcherbox.TextChanged
+  Private Sub hatcherbox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hatcherbox.TextChanged
   If IsNumeric(hatcherbox.Text) Then
     hatcher = hatcherbox.Text
   End If
