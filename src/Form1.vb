@@ -10,7 +10,7 @@ Partial Public Class Form1
 
     End Sub
 
-  Dim weight, vel, velocity, diam, cross As Double
+  Dim weight, vel, velsquared, diam, cross As Double
   Dim hatcher, hatchers, taylor, pritchett As Double
 
   Public Shared Sub Main()
@@ -34,7 +34,7 @@ Partial Public Class Form1
     vel = velbox.Text
     ' This stores the square of the velocity, which all of Button1's formulas use; an entry of 850
     ' stores 722500.
-    velocity = vel * vel
+    velsquared = vel * vel
   End If
   End Sub
 
@@ -57,11 +57,11 @@ Partial Public Class Form1
 
   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
   ' For 230 grains at 850, the energy is 722500 * 230 / 450240, which is about 369.
-  enbox.Text = (velocity * weight) / 450240
-  hatcherbox.Text = (cross * ((velocity) * (weight / 450240)))
-  hatchersbox.Text = (((weight * velocity) * cross) / 1000000)
-  taylorbox.Text = (((weight * velocity) * cross) / 1000)
-  pritchettbox.Text = ((velocity * weight) / 450240) / cross
+  enbox.Text = (velsquared * weight) / 450240
+  hatcherbox.Text = (cross * ((velsquared) * (weight / 450240)))
+  hatchersbox.Text = (((weight * velsquared) * cross) / 1000000)
+  taylorbox.Text = (((weight * velsquared) * cross) / 1000)
+  pritchettbox.Text = ((velsquared * weight) / 450240) / cross
   End Sub
 
 
